@@ -2,7 +2,7 @@ Partial Public Class NoFJDialog
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Score is shown as passed in; a ComboState of 3 or 4 drops the dollar sign.
+    ''' Score is shown as passed in; a ComboState of 4 or 5 drops the dollar sign.
     ''' </summary>
     Public Sub New(ByVal Score As Integer, ByVal ComboState As Integer)
         MyBase.New()
@@ -18,7 +18,7 @@ Partial Public Class NoFJDialog
         End If
         ' Negative scores get a leading minus, so -1500 shows as "-$1,500" or "-1,500".
         Select Case ComboState
-            Case 3, 4
+            Case 4, 5
                 ScoreBox.Text = Score.ToString("#,##0")
             Case Else
                 ScoreBox.Text = Score.ToString("$#,##0")
@@ -30,7 +30,7 @@ Partial Public Class NoFJDialog
         Me.Close()
     End Sub
 
-    Private Sub NoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YesButton.Click
+    Private Sub NoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoButton.Click
         Me.DialogResult = Windows.Forms.DialogResult.No
         Me.Close()
     End Sub
