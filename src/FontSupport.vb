@@ -12,7 +12,7 @@ Public NotInheritable Class FontSupport
     Public ReadOnly Families As FontFamily()
 
     Private Sub New()
-        Dim Data(0) As Byte
+        Dim Data() As Byte
         Using Stream As IO.Stream = GetType(FontSupport).Assembly.GetManifestResourceStream("LiberationSansNarrow-Bold.ttf")
             ReDim Data(CInt(Stream.Length) - 1)
             Stream.Read(Data, 0, Data.Length)
